@@ -1,0 +1,79 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class PickSheet
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
+        Me.BribeRaDataSet = New SelriRel.BribeRaDataSet()
+        Me.PickViewBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.PickViewTableAdapter = New SelriRel.BribeRaDataSetTableAdapters.PickViewTableAdapter()
+        CType(Me.BribeRaDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PickViewBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'ReportViewer1
+        '
+        Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        ReportDataSource1.Name = "DSPickSheet"
+        ReportDataSource1.Value = Me.PickViewBindingSource
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "SelriRel.PickSheet.rdlc"
+        Me.ReportViewer1.Location = New System.Drawing.Point(0, 0)
+        Me.ReportViewer1.Name = "ReportViewer1"
+        Me.ReportViewer1.Size = New System.Drawing.Size(652, 595)
+        Me.ReportViewer1.TabIndex = 0
+        '
+        'BribeRaDataSet
+        '
+        Me.BribeRaDataSet.DataSetName = "BribeRaDataSet"
+        Me.BribeRaDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'PickViewBindingSource
+        '
+        Me.PickViewBindingSource.DataMember = "PickView"
+        Me.PickViewBindingSource.DataSource = Me.BribeRaDataSet
+        '
+        'PickViewTableAdapter
+        '
+        Me.PickViewTableAdapter.ClearBeforeFill = True
+        '
+        'PickSheet
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(652, 595)
+        Me.Controls.Add(Me.ReportViewer1)
+        Me.Name = "PickSheet"
+        Me.Text = "PickSheet"
+        CType(Me.BribeRaDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PickViewBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents PickViewBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents BribeRaDataSet As SelriRel.BribeRaDataSet
+    Friend WithEvents PickViewTableAdapter As SelriRel.BribeRaDataSetTableAdapters.PickViewTableAdapter
+End Class

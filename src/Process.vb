@@ -1,0 +1,34 @@
+Public Class Process
+
+    Dim OrderNumber As String
+
+    ''' <summary>
+    ''' Call this before the form is shown, because Load puts OrderNumber in the label.
+    ''' </summary>
+    Friend Sub SetOrderNumber(OrderNum As String)
+        OrderNumber = OrderNum
+    End Sub
+
+    Private Sub Process_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        lblOrderNum.Text = "Order Number: " & OrderNumber
+        Dim lblwidth As Double = Me.Width / 2 - lblOrderNum.Width / 2
+        lblOrderNum.TextAlign = ContentAlignment.MiddleCenter
+    End Sub
+
+    Private Sub btnProcess_Click(sender As Object, e As EventArgs) Handles btnProcess.Click
+        Dim blnMeasValid As Boolean = False
+        If tbEmployee.Text.Length > 0 Then
+            dbActions.Process_Order(OrderNumber, tbEmployee.Text.ToUpper, blnMeasValid)
+        Else
+            MessageBox.Show("Employee is required")
+        End If
+
+        ' The form stays open unless blnMeasValid comes back True from Process_Order. The ticket
+        ' list refreshes only in that case.
+        If blnMeasValid Then
+            My.Forms.Main.RefreshCustTickets()
+            Me.Close()
+        End If
+
+    End Sub
+End Class
