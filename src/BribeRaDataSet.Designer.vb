@@ -58,6 +58,145 @@ Partial Public Class BribeRaDataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableColors = CType(MyBase.Tables("Colors"),ColorsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableColors) Is Nothing) Then
+                Me.tableColors.InitVars
+            End If
+        End If
+        Me.tableCountDetail = CType(MyBase.Tables("CountDetail"),CountDetailDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableCountDetail) Is Nothing) Then
+                Me.tableCountDetail.InitVars
+            End If
+        End If
+        Me.tableCountMaster = CType(MyBase.Tables("CountMaster"),CountMasterDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableCountMaster) Is Nothing) Then
+                Me.tableCountMaster.InitVars
+            End If
+        End If
+        Me.tableInvAdjust = CType(MyBase.Tables("InvAdjust"),InvAdjustDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableInvAdjust) Is Nothing) Then
+                Me.tableInvAdjust.InitVars
+            End If
+        End If
+        Me.tableItems = CType(MyBase.Tables("Items"),ItemsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableItems) Is Nothing) Then
+                Me.tableItems.InitVars
+            End If
+        End If
+        Me.tableOrderDetail = CType(MyBase.Tables("OrderDetail"),OrderDetailDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableOrderDetail) Is Nothing) Then
+                Me.tableOrderDetail.InitVars
+            End If
+        End If
+        Me.tableOrderMaster = CType(MyBase.Tables("OrderMaster"),OrderMasterDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableOrderMaster) Is Nothing) Then
+                Me.tableOrderMaster.InitVars
+            End If
+        End If
+        Me.tableShipmentDetail = CType(MyBase.Tables("ShipmentDetail"),ShipmentDetailDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableShipmentDetail) Is Nothing) Then
+                Me.tableShipmentDetail.InitVars
+            End If
+        End If
+        Me.tableShipmentMaster = CType(MyBase.Tables("ShipmentMaster"),ShipmentMasterDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableShipmentMaster) Is Nothing) Then
+                Me.tableShipmentMaster.InitVars
+            End If
+        End If
+        Me.tableAllOrders = CType(MyBase.Tables("AllOrders"),AllOrdersDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAllOrders) Is Nothing) Then
+                Me.tableAllOrders.InitVars
+            End If
+        End If
+        Me.tableFullInventory = CType(MyBase.Tables("FullInventory"),FullInventoryDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableFullInventory) Is Nothing) Then
+                Me.tableFullInventory.InitVars
+            End If
+        End If
+        Me.tableItems_Query = CType(MyBase.Tables("Items_Query"),Items_QueryDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableItems_Query) Is Nothing) Then
+                Me.tableItems_Query.InitVars
+            End If
+        End If
+        Me.tablePendingOrders = CType(MyBase.Tables("PendingOrders"),PendingOrdersDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablePendingOrders) Is Nothing) Then
+                Me.tablePendingOrders.InitVars
+            End If
+        End If
+        Me.tablePendingOrdersSum = CType(MyBase.Tables("PendingOrdersSum"),PendingOrdersSumDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablePendingOrdersSum) Is Nothing) Then
+                Me.tablePendingOrdersSum.InitVars
+            End If
+        End If
+        Me.tablePickView = CType(MyBase.Tables("PickView"),PickViewDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablePickView) Is Nothing) Then
+                Me.tablePickView.InitVars
+            End If
+        End If
+        Me.tablevInvAdjust = CType(MyBase.Tables("vInvAdjust"),vInvAdjustDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablevInvAdjust) Is Nothing) Then
+                Me.tablevInvAdjust.InitVars
+            End If
+        End If
+        Me.tableUsageView = CType(MyBase.Tables("UsageView"),UsageViewDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableUsageView) Is Nothing) Then
+                Me.tableUsageView.InitVars
+            End If
+        End If
+        Me.tablev_AllOrders = CType(MyBase.Tables("v_AllOrders"),v_AllOrdersDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablev_AllOrders) Is Nothing) Then
+                Me.tablev_AllOrders.InitVars
+            End If
+        End If
+        Me.relationCountMasterCountDetail = Me.Relations("CountMasterCountDetail")
+        Me.relationItemsCountDetail = Me.Relations("ItemsCountDetail")
+        Me.relationItemsInvAdjust = Me.Relations("ItemsInvAdjust")
+        Me.relationColorsItems = Me.Relations("ColorsItems")
+        Me.relationItemsOrderDetail = Me.Relations("ItemsOrderDetail")
+        Me.relationOrderMasterOrderDetail = Me.Relations("OrderMasterOrderDetail")
+        Me.relationItemsShipmentDetail = Me.Relations("ItemsShipmentDetail")
+        Me.relationShipmentMasterShipmentDetail = Me.Relations("ShipmentMasterShipmentDetail")
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Private Sub InitClass()
         Me.DataSetName = "BribeRaDataSet"
         Me.Prefix = ""
@@ -508,6 +647,150 @@ Partial Public Class BribeRaDataSet
         Public Sub RemoveColorsRow(ByVal row As ColorsRow)
             Me.Rows.Remove(row)
         End Sub
+        
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class CountDetailDataTable
+        Inherits Global.System.Data.TypedTableBase(Of CountDetailRow)
+        
+        Private columnDetailID As Global.System.Data.DataColumn
+        
+        Private columnInvCntMasterId As Global.System.Data.DataColumn
+        
+        Private columnPartID As Global.System.Data.DataColumn
+        
+        Private columnNewQty As Global.System.Data.DataColumn
+        
+        Private columnOldQty As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "CountDetail"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DetailIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDetailID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property InvCntMasterIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInvCntMasterId
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PartIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPartID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property NewQtyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNewQty
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property OldQtyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOldQty
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnDetailID = MyBase.Columns("DetailID")
+            Me.columnInvCntMasterId = MyBase.Columns("InvCntMasterId")
+            Me.columnPartID = MyBase.Columns("PartID")
+            Me.columnNewQty = MyBase.Columns("NewQty")
+            Me.columnOldQty = MyBase.Columns("OldQty")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnDetailID = New Global.System.Data.DataColumn("DetailID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDetailID)
+            Me.columnInvCntMasterId = New Global.System.Data.DataColumn("InvCntMasterId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInvCntMasterId)
+            Me.columnPartID = New Global.System.Data.DataColumn("PartID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPartID)
+            Me.columnNewQty = New Global.System.Data.DataColumn("NewQty", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNewQty)
+            Me.columnOldQty = New Global.System.Data.DataColumn("OldQty", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOldQty)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnDetailID}, true))
+            Me.columnDetailID.AutoIncrement = true
+            Me.columnDetailID.AutoIncrementSeed = -1
+            Me.columnDetailID.AutoIncrementStep = -1
+            Me.columnDetailID.AllowDBNull = false
+            Me.columnDetailID.Unique = true
+        End Sub
+        
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class CountMasterDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "CountMaster"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property InvCntMasterIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInvCntMasterId
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CountedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCounted
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EmployeeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEmployee
+            End Get
+        End Property
         
     End Class
     

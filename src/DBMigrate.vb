@@ -18,7 +18,7 @@ Public Class DBMigrate
         ' WithTransaction runs the whole batch as one transaction, so a failing script leaves none
         ' of the batch applied.
         Dim upgrader =
-                DeployChanges.To.SQLiteDatabase(dbActions.Get_Connection_String()).WithScriptsEmbeddedInAssembly(System.Reflection.Assembly.GetExecutingAssembly()).LogToAutodetectedLog().LogToConsole().LogScriptOutput().WithTransaction().Build()
+                DeployChanges.To.SQLiteDatabase(New DbUp.Sqlite.Helpers.SharedConnection(New SQLiteConnection(dbActions.Get_Connection_String()))).WithScriptsEmbeddedInAssembly(System.Reflection.Assembly.GetExecutingAssembly()).LogToConsole().LogScriptOutput().WithTransaction().Build()
 
         ' DbUp compares the embedded scripts with its own journal, so only scripts not yet
         ' recorded appear here.

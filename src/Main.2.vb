@@ -106,7 +106,7 @@ Partial Public Class Main
         Build_DGV(dtToView, dgvActuals)
         Dim cs As New DataGridViewCellStyle
         With cs
-            .BackColor = Color.LightGray
+            .BackColor = System.Drawing.Color.LightGray
         End With
         ' Gray marks the first five columns as reference data. This sets color only, not ReadOnly.
         dgvActuals.Columns(0).DefaultCellStyle = cs
@@ -135,7 +135,7 @@ Partial Public Class Main
         dgvCustOrder.Columns.Clear()
         Dim cs As New DataGridViewCellStyle
         With cs
-            .BackColor = Color.LightGray
+            .BackColor = System.Drawing.Color.LightGray
         End With
         Dim locationCol As New DataGridViewTextBoxColumn
         With locationCol
@@ -318,7 +318,7 @@ Partial Public Class Main
             If IsNumeric(sorderNum) Then
                 Dim orderUrl As String = dbActions.Get_Option_Value("OrderURL").replace("<ORDERNUM>", sorderNum)
                 logger.Debug("Opening online order system at the following url: " & orderUrl)
-                Process.Start(orderUrl)
+                System.Diagnostics.Process.Start(orderUrl)
             Else
                 MessageBox.Show("Order number is not a valid portal order number")
             End If
@@ -438,7 +438,7 @@ Partial Public Class Main
         Build_DGV(dtToView, dgvMinimums)
         Dim cs As New DataGridViewCellStyle
         With cs
-            .BackColor = Color.LightGray
+            .BackColor = System.Drawing.Color.LightGray
         End With
         ' Gray marks the first five columns as reference data. This sets color only, not ReadOnly.
         dgvMinimums.Columns(0).DefaultCellStyle = cs
