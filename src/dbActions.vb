@@ -350,8 +350,8 @@ Public Class dbActions
                         AddItemHistory("Desc" & HistID, dr("items_id"), sqlcon, sqltrans)
 
                         strColor = dr("color")
-                        ' Width and height are the raw decimal values, not fractions, e.g. 23.5
-                        ' and 64 give "(<short colour>) 23.5x64".
+                        ' Width and height are the fraction columns, e.g. 23.5 and 64 give
+                        ' "(<short colour>) 23 1/2x64", as CreatePart writes it.
                         strSizeDesc = "(" & GetColorAbv(strColor) & ") " & dr("width") & "x" & dr("Height")
 
                         Using sqlcmd As New SQLite.SQLiteCommand(UpdateDesc, sqlcon, sqltrans)
