@@ -1221,8 +1221,10 @@ Public Class dbActions
             Return dtInv
         Else
             ' CopyToDataTable throws when no rows pass the filter, so an inventory with no parts,
-            ' or only deleted ones, raises here.
-            Dim dtUnDel As DataTable = dtInv.Select("deleted = 0").CopyToDataTable
+            ' or only deleted ones, gives an empty clone that keeps the columns.
+            Dim drUnDel As DataRow() = dtInv.Select("deleted = 0")
+            If drUnDel.Length = 0 Then Return dtInv.Clone
+            Dim dtUnDel As DataTable = drUnDel.CopyToDataTable
             Return dtUnDel
         End If
 

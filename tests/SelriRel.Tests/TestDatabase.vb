@@ -9,6 +9,10 @@ Imports System.Data.SQLite
 Friend Module TestDatabase
 
     Function Create() As String
+        ' Forms a previous test opened are let go first.
+        For Each leftover As Form In Application.OpenForms.Cast(Of Form).ToList()
+            leftover.Dispose()
+        Next
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "selrirel-" & Guid.NewGuid().ToString("N") & ".db")
         Using con As New SQLiteConnection("Data Source=" & path)
             con.Open()
@@ -42,6 +46,26 @@ Friend Module TestDatabase
             Execute("insert into t_OrderDetail(MasterID, OrderNumber, ItemID, Qty, Location, MesWidth, MesHeight) values (?, ?, ?, 1, 'KITCHEN', 30, 60)", masterId, orderNumber, itemId)
         Next
         Return masterId
+    End Function
+
+    ''' <summary>Shows Main as the program starts it, as the active form (SetPanel reads it).</summary>
+    Function ShowMain() As Main
+        Dim frm As New Main
+        frm.Show()
+        frm.Activate()
+        Application.DoEvents()
+        Return frm
+    End Function
+
+    ''' <summary>The last form of this type that the job opened.</summary>
+    Function Opened(Of T As Form)() As T
+        Application.DoEvents()
+        Return Application.OpenForms.OfType(Of T)().Last()
+    End Function
+
+    ''' <summary>The rows a report window handed to its viewer under this data set name.</summary>
+    Function ReportRows(viewer As Microsoft.Reporting.WinForms.ReportViewer, name As String) As DataTable
+        Return DirectCast(viewer.LocalReport.DataSources.Single(Function(s) s.Name = name).Value, DataTable)
     End Function
 
     Sub Execute(sql As String, ParamArray values() As Object)
