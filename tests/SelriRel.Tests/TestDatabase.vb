@@ -63,6 +63,12 @@ Friend Module TestDatabase
         Return Application.OpenForms.OfType(Of T)().Last()
     End Function
 
+    ''' <summary>A right mouse button press on a grid cell, as the grid's MouseDown handlers see it.</summary>
+    Sub RightClick(grid As DataGridView, column As Integer, row As Integer)
+        Dim cell As Drawing.Rectangle = grid.GetCellDisplayRectangle(column, row, False)
+        GetType(DataGridView).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New MouseEventArgs(MouseButtons.Right, 1, cell.X + 2, cell.Y + 2, 0)})
+    End Sub
+
     ''' <summary>The rows a report window handed to its viewer under this data set name.</summary>
     Function ReportRows(viewer As Microsoft.Reporting.WinForms.ReportViewer, name As String) As DataTable
         Return DirectCast(viewer.LocalReport.DataSources.Single(Function(s) s.Name = name).Value, DataTable)
