@@ -318,7 +318,7 @@ Partial Public Class Main
             If IsNumeric(sorderNum) Then
                 Dim orderUrl As String = dbActions.Get_Option_Value("OrderURL").replace("<ORDERNUM>", sorderNum)
                 logger.Debug("Opening online order system at the following url: " & orderUrl)
-                System.Diagnostics.Process.Start(orderUrl)
+                OpenWithShell(orderUrl)
             Else
                 MessageBox.Show("Order number is not a valid portal order number")
             End If

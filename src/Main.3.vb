@@ -414,7 +414,7 @@ Partial Public Class Main
 
     Private Sub OpenLogFolderToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenLogFolderToolStripMenuItem.Click
         Dim path As String = My.Application.Info.DirectoryPath + "\logs"
-        System.Diagnostics.Process.Start(UserDataLogPath)
+        OpenWithShell(UserDataLogPath)
     End Sub
 
 #Region "Update Functions"

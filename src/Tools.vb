@@ -169,6 +169,18 @@ Public Class Tools
         End If
     End Function
 
+    ''' <summary>
+    ''' Hands a folder or address to the system's opener. Mono on Linux no longer passes these to
+    ''' xdg-open itself (its Process.Start refuses them), so xdg-open is called when that happens.
+    ''' </summary>
+    Public Shared Sub OpenWithShell(target As String)
+        Try
+            System.Diagnostics.Process.Start(target)
+        Catch ex As System.ComponentModel.Win32Exception When Environment.OSVersion.Platform = PlatformID.Unix
+            System.Diagnostics.Process.Start("xdg-open", """" & target.Replace("\"c, "/"c) & """")
+        End Try
+    End Sub
+
     Public Shared Sub Filter_InvDGV(ByRef dv As DataView, Optional strSearchBox As String = "", Optional strColor As String = Nothing)
         Dim colorfilter As String = ""
         Dim sizefilter As String = ""
