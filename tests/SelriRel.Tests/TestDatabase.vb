@@ -59,7 +59,10 @@ Friend Module TestDatabase
 
     ''' <summary>The last form of this type that the job opened.</summary>
     Function Opened(Of T As Form)() As T
-        Application.DoEvents()
+        For i As Integer = 1 To 5
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
         Return Application.OpenForms.OfType(Of T)().Last()
     End Function
 
