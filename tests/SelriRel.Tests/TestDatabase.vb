@@ -8,12 +8,17 @@ Imports System.Data.SQLite
 ''' </summary>
 Friend Module TestDatabase
 
+    Private previous As String
+
     Function Create() As String
         ' Forms a previous test opened are let go first.
         For Each leftover As Form In Application.OpenForms.Cast(Of Form).ToList()
             leftover.Dispose()
         Next
+        Data.SQLite.SQLiteConnection.ClearAllPools()
+        If previous IsNot Nothing Then IO.File.Delete(previous)
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "selrirel-" & Guid.NewGuid().ToString("N") & ".db")
+        previous = path
         Using con As New SQLiteConnection("Data Source=" & path)
             con.Open()
             Using cmd As New SQLiteCommand(IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "schema.sql")), con)
