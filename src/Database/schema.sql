@@ -125,40 +125,31 @@ SELECT d.ItemID, d.Qty, m.InstallDate
 FROM t_OrderDetail d JOIN t_OrderMaster m ON m.ID = d.MasterID
 WHERE m.Processed = 0;
 
+-- One row per part, without what is pending.
+CREATE VIEW v_InventoryParts AS
+SELECT i.ID AS items_id, c.ID AS colors_id, c.Color AS color, c.Inv_Color AS inv_color,
+       i.Width AS width, i.Height AS height, i.MinOnHand AS minonhand,
+       i.Description AS description, i.QtyOnHand AS qtyonhand, i.Deleted AS deleted,
+       i.ExactSize AS ExactSize, i.UnitPrice AS Cost, ifnull(p.desc, '') AS SourceDesc
+FROM t_items i JOIN t_colors c ON c.ID = i.ColorID LEFT JOIN t_pricing p ON p.ID = i.PricingID;
+
+-- The inventory with what open orders need: all of them, or those installing within 7 or 10 days.
 CREATE VIEW v_FullInventory AS
-SELECT items_id, colors_id, color, inv_color, width, height, minonhand, description, qtyonhand,
-       deleted, ExactSize, Cost, SourceDesc, pendqty, qtyonhand - pendqty AS available,
-       max(minonhand - (qtyonhand - pendqty), 0) AS recomended
-FROM (SELECT i.ID AS items_id, c.ID AS colors_id, c.Color AS color, c.Inv_Color AS inv_color,
-             i.Width AS width, i.Height AS height, i.MinOnHand AS minonhand,
-             i.Description AS description, i.QtyOnHand AS qtyonhand, i.Deleted AS deleted,
-             i.ExactSize AS ExactSize, i.UnitPrice AS Cost, ifnull(p.desc, '') AS SourceDesc,
-             (SELECT ifnull(sum(o.Qty), 0) FROM v_OpenOrderLines o WHERE o.ItemID = i.ID) AS pendqty
-      FROM t_items i JOIN t_colors c ON c.ID = i.ColorID LEFT JOIN t_pricing p ON p.ID = i.PricingID);
+SELECT *, qtyonhand - pendqty AS available, max(minonhand - (qtyonhand - pendqty), 0) AS recomended
+FROM (SELECT b.*, (SELECT ifnull(sum(o.Qty), 0) FROM v_OpenOrderLines o WHERE o.ItemID = b.items_id) AS pendqty
+      FROM v_InventoryParts b);
 
 CREATE VIEW v_FullInventory7Days AS
-SELECT items_id, colors_id, color, inv_color, width, height, minonhand, description, qtyonhand,
-       deleted, ExactSize, Cost, SourceDesc, pendqty, qtyonhand - pendqty AS available,
-       max(minonhand - (qtyonhand - pendqty), 0) AS recomended
-FROM (SELECT i.ID AS items_id, c.ID AS colors_id, c.Color AS color, c.Inv_Color AS inv_color,
-             i.Width AS width, i.Height AS height, i.MinOnHand AS minonhand,
-             i.Description AS description, i.QtyOnHand AS qtyonhand, i.Deleted AS deleted,
-             i.ExactSize AS ExactSize, i.UnitPrice AS Cost, ifnull(p.desc, '') AS SourceDesc,
-             (SELECT ifnull(sum(o.Qty), 0) FROM v_OpenOrderLines o WHERE o.ItemID = i.ID
-                 AND date(o.InstallDate) <= date('now', 'localtime', '+7 days')) AS pendqty
-      FROM t_items i JOIN t_colors c ON c.ID = i.ColorID LEFT JOIN t_pricing p ON p.ID = i.PricingID);
+SELECT *, qtyonhand - pendqty AS available, max(minonhand - (qtyonhand - pendqty), 0) AS recomended
+FROM (SELECT b.*, (SELECT ifnull(sum(o.Qty), 0) FROM v_OpenOrderLines o WHERE o.ItemID = b.items_id
+                   AND date(o.InstallDate) <= date('now', 'localtime', '+7 days')) AS pendqty
+      FROM v_InventoryParts b);
 
 CREATE VIEW v_FullInventory10Days AS
-SELECT items_id, colors_id, color, inv_color, width, height, minonhand, description, qtyonhand,
-       deleted, ExactSize, Cost, SourceDesc, pendqty, qtyonhand - pendqty AS available,
-       max(minonhand - (qtyonhand - pendqty), 0) AS recomended
-FROM (SELECT i.ID AS items_id, c.ID AS colors_id, c.Color AS color, c.Inv_Color AS inv_color,
-             i.Width AS width, i.Height AS height, i.MinOnHand AS minonhand,
-             i.Description AS description, i.QtyOnHand AS qtyonhand, i.Deleted AS deleted,
-             i.ExactSize AS ExactSize, i.UnitPrice AS Cost, ifnull(p.desc, '') AS SourceDesc,
-             (SELECT ifnull(sum(o.Qty), 0) FROM v_OpenOrderLines o WHERE o.ItemID = i.ID
-                 AND date(o.InstallDate) <= date('now', 'localtime', '+10 days')) AS pendqty
-      FROM t_items i JOIN t_colors c ON c.ID = i.ColorID LEFT JOIN t_pricing p ON p.ID = i.PricingID);
+SELECT *, qtyonhand - pendqty AS available, max(minonhand - (qtyonhand - pendqty), 0) AS recomended
+FROM (SELECT b.*, (SELECT ifnull(sum(o.Qty), 0) FROM v_OpenOrderLines o WHERE o.ItemID = b.items_id
+                   AND date(o.InstallDate) <= date('now', 'localtime', '+10 days')) AS pendqty
+      FROM v_InventoryParts b);
 
 CREATE VIEW [Items Query] AS
 SELECT i.ID, c.Color, i.Width, i.Height, i.MinOnHand, i.Description, i.QtyOnHand
