@@ -64,9 +64,8 @@ Public Class HousekeepingTests
     <Fact>
     Public Sub FatalError_IsLoggedAndEndsTheProgram()
         Dim args As New ApplicationServices.UnhandledExceptionEventArgs(False, New InvalidOperationException("boom"))
-        Dim onUnhandled = GetType(SelriRel.My.MyApplication).GetMethod("MyApplication_UnhandledException", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Using boxes As New MessageBoxes
-            Dim logged = LogMessages(Sub() onUnhandled.Invoke(New SelriRel.My.MyApplication, {Nothing, args}))
+            Dim logged = LogMessages(Sub() CallHidden(New SelriRel.My.MyApplication, GetType(SelriRel.My.MyApplication), "MyApplication_UnhandledException", Nothing, args))
             Assert.Contains("System.InvalidOperationException: boom", logged.Single())
             Assert.Equal({"Fatal error encountered. Application will now exit"}, boxes.Texts)
         End Using

@@ -54,11 +54,9 @@ Public Class ReportTests
         AddOrder("A1", Date.Today.AddDays(3), narrow, narrow, wide, -2)
         Using main As Main = ShowMain()
             main.ViewOrdersToolStripMenuItem.PerformClick()
-            main.dgvCustTickets.CurrentCell = main.dgvCustTickets(0, 0)
             Dim grid As DataGridView = main.dgvCustTickets
             Dim viewColumn As Integer = grid.Columns.Cast(Of DataGridViewColumn).First(Function(c) TypeOf c Is DataGridViewButtonColumn).Index
-            Dim onCellContentClick = GetType(Main).GetMethod("dgvCustTickets_CellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            onCellContentClick.Invoke(main, {grid, New DataGridViewCellEventArgs(viewColumn, 0)})
+            CallHidden(main, GetType(Main), "dgvCustTickets_CellContentClick", grid, New DataGridViewCellEventArgs(viewColumn, 0))
             Dim sheet As PickSheet = Opened(Of PickSheet)()
             Dim summed = ReportRows(sheet.ReportViewer1, "DSPickSheet")
             Assert.Equal({"30:2:1", "40 1/2:1:1"}, summed.AsEnumerable().Select(Function(r) r("Width") & ":" & r("Qty") & ":" & r("LongBlinds")))

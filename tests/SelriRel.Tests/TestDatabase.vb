@@ -71,10 +71,15 @@ Friend Module TestDatabase
         Return Application.OpenForms.OfType(Of T)().Last()
     End Function
 
+    ''' <summary>Calls a non-public method of a form or control, as its event would.</summary>
+    Sub CallHidden(target As Object, declaringType As Type, name As String, ParamArray args() As Object)
+        declaringType.GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, args)
+    End Sub
+
     ''' <summary>A right mouse button press on a grid cell, as the grid's MouseDown handlers see it.</summary>
     Sub RightClick(grid As DataGridView, column As Integer, row As Integer)
         Dim cell As Drawing.Rectangle = grid.GetCellDisplayRectangle(column, row, False)
-        GetType(DataGridView).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New MouseEventArgs(MouseButtons.Right, 1, cell.X + 2, cell.Y + 2, 0)})
+        CallHidden(grid, GetType(DataGridView), "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, cell.X + 2, cell.Y + 2, 0))
     End Sub
 
     ''' <summary>The rows a report window handed to its viewer under this data set name.</summary>

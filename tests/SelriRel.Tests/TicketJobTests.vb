@@ -106,7 +106,7 @@ Public Class TicketJobTests
             Assert.Equal(2, alts.dgvAlts.Rows.Count)
             alts.dgvAlts.CurrentCell = alts.dgvAlts(0, 1)
             ' The Update button is hidden; a double-click on the row sends it back.
-            GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(alts.dgvAlts, {New DataGridViewCellEventArgs(0, 1)})
+            CallHidden(alts.dgvAlts, GetType(DataGridView), "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 1))
             Assert.Equal("(W) 31x66", row.Cells(3).Value)
             Assert.True(alts.IsDisposed)
         End Using
@@ -141,7 +141,7 @@ Public Class TicketJobTests
             main.rbSearchAll.Checked = True
             main.btnTicketSearch.PerformClick()
             Assert.Equal("C3", orders())
-            main.llClear.GetType().GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.llClear, {New LinkLabelLinkClickedEventArgs(Nothing)})
+            CallHidden(main.llClear, GetType(LinkLabel), "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
             main.cbTicketSearchColor.SelectedValue = CLng(Scalar("select ID from t_colors where Color = 'White'"))
             main.tbTicketSearchWidth.Text = "30"
             main.tbTicketSearchHeight.Text = "60"
@@ -157,8 +157,7 @@ Public Class TicketJobTests
         AddOrder("A1", Date.Today, AddPart("White", 30, 60, 2))
         Using main As Main = ShowMain(), boxes As New MessageBoxes(DialogResult.Yes)
             main.ViewOrdersToolStripMenuItem.PerformClick()
-            Dim onCellContentClick = GetType(Main).GetMethod("dgvCustTickets_CellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            onCellContentClick.Invoke(main, {main.dgvCustTickets, New DataGridViewCellEventArgs(1, 0)})
+            CallHidden(main, GetType(Main), "dgvCustTickets_CellContentClick", main.dgvCustTickets, New DataGridViewCellEventArgs(1, 0))
             RightClick(main.dgvCustTickets, 1, 0)
             main.custTicketDelete.PerformClick()
             Assert.Equal({"Order number is not a valid portal order number", "Do you wish to delete customer order A1?"}, boxes.Texts)
