@@ -3,7 +3,6 @@
 ' and, for each DataSet of the report, shows the data source of that name in a read-only grid with
 ' the report's fields as columns. A missing report or data source shows its error in the control.
 Imports System.Collections.ObjectModel
-Imports System.Data
 Imports System.Drawing
 Imports System.IO
 Imports System.Linq

@@ -58,7 +58,13 @@ Friend Module TestDatabase
         Dim frm As New Main
         frm.Show()
         frm.Activate()
-        Application.DoEvents()
+        ' The window manager activates it a moment later.
+        Dim waited As Integer = 0
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+            waited += 1
+        Loop Until Form.ActiveForm Is frm OrElse waited = 200
         Return frm
     End Function
 
@@ -88,15 +94,7 @@ Friend Module TestDatabase
     End Function
 
     Sub Execute(sql As String, ParamArray values() As Object)
-        Using con As New SQLiteConnection(dbActions.Get_Connection_String())
-            con.Open()
-            Using cmd As New SQLiteCommand(sql, con)
-                For Each value In values
-                    cmd.Parameters.AddWithValue(Nothing, value)
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
+        Scalar(sql, values)
     End Sub
 
     Function Scalar(sql As String, ParamArray values() As Object) As Object
