@@ -160,12 +160,13 @@ SELECT OrderNumber, DateEntered, DateProcessed, Processed, ProcessedBy, InstallD
        IncludesCustoms, Address
 FROM t_OrderMaster;
 
--- Custom (-2) and HP (-3) lines have no part: their description says so, their size is 0 and
--- their colour is the order's colour from its other lines.
+-- Custom (-2) and HP (-3) lines have no part: their description says so, their size is 0.0 (a
+-- real: sorted first, an integer 0 would make the table column whole numbers) and their colour is
+-- the order's colour from its other lines.
 CREATE VIEW v_PickView AS
 SELECT d.MasterID AS masterid, m.OrderNumber, m.DateEntered, m.InstallDate, m.Returns,
        m.IncludesCustoms, m.OrderNotes, m.Address, 0 AS LongBlinds, d.Location, d.MesWidth,
-       d.MesHeight, d.Qty, d.ItemID, ifnull(i.Width, 0) AS Width, ifnull(i.Height, 0) AS Height,
+       d.MesHeight, d.Qty, d.ItemID, ifnull(i.Width, 0.0) AS Width, ifnull(i.Height, 0.0) AS Height,
        CASE d.ItemID WHEN -2 THEN 'Custom' WHEN -3 THEN 'HP' ELSE i.Description END AS Description,
        ifnull(i.ExactSize, 0) AS ExactSize,
        ifnull(c.Color, (SELECT c2.Color FROM t_OrderDetail d2 JOIN t_items i2 ON i2.ID = d2.ItemID

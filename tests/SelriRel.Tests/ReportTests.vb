@@ -63,7 +63,10 @@ Public Class ReportTests
             Dim measured = ReportRows(sheet.ReportViewer1, "DSMeasures")
             Assert.Equal(4, measured.Rows.Count)
             Assert.Contains("Custom", measured.AsEnumerable().Select(Function(r) CStr(r("Description"))))
+            ' The Custom line sorts first; the part widths after it keep their fractions.
+            Assert.Contains("40 1/2", measured.AsEnumerable().Select(Function(r) CStr(r("Width"))))
         End Using
+        Assert.Contains("40 1/2", dbActions.Get_EditTicket_DT("A1").AsEnumerable().Select(Function(r) CStr(r("AssignWidthFrac"))))
     End Sub
 
     <Fact>
