@@ -49,11 +49,13 @@ Public Class EditTicket
         tbOrderNotes.Text = dtTicket.Rows(0).Item("OrderNotes").ToString
         tbAddress.Text = dtTicket.Rows(0).Item("Address").ToString
 
-        ' Bind the grid only after the saved color is selected. Otherwise the color-change handler
+        ' Fill the grid only after the saved color is selected. Otherwise the color-change handler
         ' would re-derive sizes and overwrite the stored descriptions; the Load_Avail call below
-        ' keeps them and only fills counts.
-        dgvEditTicket.AutoGenerateColumns = False
-        dgvEditTicket.DataSource = dtTicket
+        ' keeps them and only fills counts. Mono's DataGridView does not add a row typed into the
+        ' new row to a bound table, so the lines go into the grid's own rows, which Save reads.
+        For Each dr As DataRow In dtTicket.Rows
+            dgvEditTicket.Rows.Add(dr("Location"), dr("MesWidthFrac"), dr("MesHeightFrac"), dr("Description"))
+        Next
 
 
         ' get cut cost option for later use

@@ -13,13 +13,15 @@ Public Class Options
 
     Private Sub Fill_Colors()
         Dim resultColors As DataTable
-        Dim view As DataView
 
         resultColors = dbActions.GetColorDT
 
-        dgvColors.AutoGenerateColumns = False
-        view = resultColors.DefaultView
-        dgvColors.DataSource = view
+        ' Mono's DataGridView does not add a row typed into the new row to a bound table, so the
+        ' colours are copied into the grid's own rows and Save reads them back from there.
+        dgvColors.Rows.Clear()
+        For Each dr As DataRow In resultColors.Rows
+            dgvColors.Rows.Add(dr.ItemArray)
+        Next
 
         'Check to see if color is in use before allowing delete
         Dim row As DataGridViewRow
@@ -97,7 +99,10 @@ Public Class Options
 
         ' Colours and URL are stored only after all three numeric checks pass.
         Dim table As DataTable
-        table = CType(dgvColors.DataSource, DataView).ToTable
+        table = dbActions.GetColorDT.Clone
+        For Each row As DataGridViewRow In dgvColors.Rows
+            If Not row.IsNewRow Then table.Rows.Add(row.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value).ToArray)
+        Next
         dbActions.Update_Colors(table)
 
         dbActions.Set_Option_Value("OrderURL", tbURL.Text)

@@ -29,6 +29,17 @@ Public Class OptionsTests
     End Sub
 
     <Fact>
+    Public Sub Options_ColourTypedIntoTheNewRow_StaysOneRowWithItsValues()
+        CreateWithOptions()
+        Using frm As New Options
+            frm.Show()
+            TypeCells(frm.dgvColors, frm.optionsColorName.Index, frm.dgvColors.NewRowIndex, Keys.Tab, "Gray", "GRY", "G")
+            Dim typed = frm.dgvColors.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(1).Value & "|" & r.Cells(2).Value & "|" & r.Cells(3).Value)
+            Assert.Equal({"Black|BLACK LABEL|B", "White|WHITE LABEL|W", "Gray|GRY|G"}, typed)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Update_Colors_RenamesInsertsAndDeletesUnused()
         CreateWithOptions()
         Dim table As DataTable = dbActions.GetColorDT()

@@ -88,6 +88,20 @@ Friend Module TestDatabase
         CallHidden(grid, GetType(DataGridView), "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, cell.X + 2, cell.Y + 2, 0))
     End Sub
 
+    ''' <summary>
+    ''' Types into a grid as a user does, from the given cell on: each cell is entered, edited and
+    ''' left with the key (Tab or Enter).
+    ''' </summary>
+    Sub TypeCells(grid As DataGridView, column As Integer, row As Integer, leaveWith As Keys, ParamArray values() As String)
+        grid.Focus()
+        grid.CurrentCell = grid(column, row)
+        For Each value In values
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = value
+            CallHidden(grid, GetType(DataGridView), If(leaveWith = Keys.Enter, "ProcessEnterKey", "ProcessTabKey"), leaveWith)
+        Next
+    End Sub
+
     ''' <summary>The rows a report window handed to its viewer under this data set name.</summary>
     Function ReportRows(viewer As Microsoft.Reporting.WinForms.ReportViewer, name As String) As DataTable
         Return DirectCast(viewer.LocalReport.DataSources.Single(Function(s) s.Name = name).Value, DataTable)

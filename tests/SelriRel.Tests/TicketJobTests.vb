@@ -197,6 +197,25 @@ Public Class TicketJobTests
     End Sub
 
     <Fact>
+    Public Sub EditTicket_SavesAnEditedWidthAndALineTypedIntoTheNewRow()
+        CreateWithOptions()
+        AddPart("White", 30, 60, 2)
+        Dim wide As Integer = AddPart("White", 35, 72, 3)
+        AddOrder("A1", Date.Today.AddDays(9), AddPart("White", 29, 60, 2))
+        Using main As Main = ShowMain(), boxes As New MessageBoxes(DialogResult.No)
+            main.ViewOrdersToolStripMenuItem.PerformClick()
+            RightClick(main.dgvCustTickets, 1, 0)
+            main.EditTicketToolStripMenuItem.PerformClick()
+            Dim grid As DataGridView = Opened(Of EditTicket)().dgvEditTicket
+            TypeCells(grid, 1, 0, Keys.Enter, "30")
+            TypeCells(grid, 0, grid.NewRowIndex, Keys.Tab, "Loft", "34", "71")
+            Assert.Equal({"(W) 30x60|2", "(W) 35x72|3"}, grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(3).Value & "|" & r.Cells(4).Value))
+            Opened(Of EditTicket)().btnETSave.PerformClick()
+        End Using
+        Assert.Equal(String.Format("KITCHEN:30.0:{0},LOFT:34.0:{1}", wide - 1, wide), Scalar("select group_concat(Location || ':' || MesWidth || ':' || ItemID) from (select * from t_OrderDetail order by ID)"))
+    End Sub
+
+    <Fact>
     Public Sub ProcessPanel_TakesStockOutAndUnProcessPutsItBack()
         CreateWithOptions()
         Dim part As Integer = AddPart("White", 30, 60, 5)
