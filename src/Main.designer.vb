@@ -395,7 +395,7 @@ Partial Class Main
         Me.invHeight.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         'invExact
         Me.invExact.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
-        Me.invExact.DataPropertyName = "ExactSize"
+        Me.invExact.DataPropertyName = "ExactBool"
         Me.invExact.FalseValue = "0"
         Me.invExact.HeaderText = "Exact Size"
         Me.invExact.IndeterminateValue = "0"
@@ -667,7 +667,7 @@ Partial Class Main
         Me.ActualsHeight.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         'cntExact
         Me.cntExact.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
-        Me.cntExact.DataPropertyName = "ExactSize"
+        Me.cntExact.DataPropertyName = "ExactBool"
         Me.cntExact.FalseValue = "0"
         Me.cntExact.FillWeight = 26.77513!
         Me.cntExact.HeaderText = "Exact Size"
@@ -949,7 +949,7 @@ Partial Class Main
         Me.minHeight.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         'minExact
         Me.minExact.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
-        Me.minExact.DataPropertyName = "ExactSize"
+        Me.minExact.DataPropertyName = "ExactBool"
         Me.minExact.FalseValue = "0"
         Me.minExact.HeaderText = "Exact Size"
         Me.minExact.IndeterminateValue = "0"

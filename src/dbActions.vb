@@ -1210,11 +1210,14 @@ Public Class dbActions
         dtInv.Columns.Add("Width", GetType(String))
         dtInv.Columns.Add("Height", GetType(String))
         dtInv.Columns.Add("ExactStr", GetType(String))
+        ' The grids' Exact Size check boxes read this: Mono checks a box only for a Boolean True.
+        dtInv.Columns.Add("ExactBool", GetType(Boolean))
 
         For Each dr As DataRow In dtInv.Rows
             dr("Width") = Tools.GetFraction(dr("widthdec"))
             dr("Height") = Tools.GetFraction(dr("heightdec"))
             dr("ExactStr") = IIf(dr("ExactSize") = 1, "✔", "")
+            dr("ExactBool") = (dr("ExactSize") = 1)
         Next dr
 
         If IncludeDeleted = True Then

@@ -84,6 +84,23 @@ Public Class InventoryJobTests
     End Sub
 
     <Fact>
+    Public Sub InventoryGrids_CheckTheExactSizeBoxOfExactPartsOnly()
+        CreateWithOptions()
+        AddPart("White", 30, 60, 1, exact:=True)
+        AddPart("White", 31, 60, 1)
+        Using main As Main = ShowMain()
+            ' Mono's check box cell draws only a Boolean True as checked.
+            Dim boxes As Func(Of DataGridView, String, Object()) = Function(grid, column) grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(column).Value).ToArray()
+            main.ViewInventoryToolStripMenuItem.PerformClick()
+            Assert.Equal(New Object() {True, False}, boxes(main.dgvViewInv, "invExact"))
+            main.EnterActualsToolStripMenuItem.PerformClick()
+            Assert.Equal(New Object() {True, False}, boxes(main.dgvActuals, "cntExact"))
+            main.UpdateMinimumsToolStripMenuItem.PerformClick()
+            Assert.Equal(New Object() {True, False}, boxes(main.dgvMinimums, "minExact"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ViewInventory_DeleteRemovesAnUnusedPart()
         CreateWithOptions()
         AddPart("White", 30, 60, 0)
