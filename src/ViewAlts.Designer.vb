@@ -228,7 +228,7 @@ Partial Class ViewAlts
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoSize = True
-        Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowOnly
         Me.ClientSize = New System.Drawing.Size(474, 521)
         Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.dgvAlts)

@@ -113,6 +113,25 @@ Public Class TicketJobTests
     End Sub
 
     <Fact>
+    Public Sub ViewAlternatives_WithoutAlternatives_SaysSoAndLowStockListsTheFittingPart()
+        CreateWithOptions()
+        AddPart("White", 23.5, 64, 0)
+        Using main As Main = OpenOrderEntry("White")
+            EnterRow(main, "k1", "23", "63")
+            RightClick(main.dgvCustOrder, 0, 0)
+            main.ViewAlternativesToolStripMenuItem.PerformClick()
+            Dim alts As ViewAlts = Opened(Of ViewAlts)()
+            Assert.Equal("No alternatives exist", alts.lblError.Text)
+            ' The window keeps its size: the box stays below the labels.
+            Assert.True(alts.Panel1.Top > alts.lblColor.Bottom)
+            alts.cbLowStock.Checked = True
+            Opened(Of ViewAlts)()
+            Assert.Equal({"(W) 23.5x64"}, alts.dgvAlts.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)))
+            Assert.True(alts.Panel1.Top > alts.dgvAlts.Bottom)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Build_DT_DGV_SkipsRowsWithAnEmptyCell()
         Using grid As New DataGridView With {.AllowUserToAddRows = False}
             grid.Columns.Add("Location", "Location")
