@@ -218,7 +218,7 @@ Public Class TicketJobTests
     <Fact>
     Public Sub EditTicket_SavesAnEditedWidthAndALineTypedIntoTheNewRow()
         CreateWithOptions()
-        AddPart("White", 30, 60, 2)
+        Dim narrow As Integer = AddPart("White", 30, 60, 2)
         Dim wide As Integer = AddPart("White", 35, 72, 3)
         AddOrder("A1", Date.Today.AddDays(9), AddPart("White", 29, 60, 2))
         Using main As Main = ShowMain(), boxes As New MessageBoxes(DialogResult.No)
@@ -231,7 +231,7 @@ Public Class TicketJobTests
             Assert.Equal({"(W) 30x60|2", "(W) 35x72|3"}, grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(3).Value & "|" & r.Cells(4).Value))
             Opened(Of EditTicket)().btnETSave.PerformClick()
         End Using
-        Assert.Equal(String.Format("KITCHEN:30.0:{0},LOFT:34.0:{1}", wide - 1, wide), Scalar("select group_concat(Location || ':' || MesWidth || ':' || ItemID) from (select * from t_OrderDetail order by ID)"))
+        Assert.Equal(String.Format("KITCHEN:30.0:{0},LOFT:34.0:{1}", narrow, wide), Scalar("select group_concat(Location || ':' || MesWidth || ':' || ItemID) from (select * from t_OrderDetail order by ID)"))
     End Sub
 
     <Fact>
