@@ -1841,9 +1841,9 @@ Public Class dbActions
             sqlcon.Close()
         End Using
 
-        ' Needs at least one existing LWF order, or Rows(0) throws. E.g. a highest suffix of 41
-        ' gives "LWF42".
-        nextnum = dtNums.Rows(0)(0) + 1
+        ' With no LWF order yet the highest suffix counts as 0, so the first number is "LWF1". E.g. a
+        ' highest suffix of 41 gives "LWF42".
+        nextnum = If(dtNums.Rows.Count = 0, 0, dtNums.Rows(0)(0)) + 1
 
         Return "LWF" & nextnum
     End Function
