@@ -243,9 +243,9 @@ Public Class EditTicket
         End If
     End Sub
     Public Sub Update_Cust_Order(intRowIdx As Integer, Width As Double, Height As Double)
-        dgvEditTicket.Rows(intRowIdx).Cells(3).Value = GetFraction(Width)
+        dgvEditTicket.Rows(intRowIdx).Cells(1).Value = GetFraction(Width)
 
-        dgvEditTicket.Rows(intRowIdx).Cells(4).Value = GetFraction(Height)
+        dgvEditTicket.Rows(intRowIdx).Cells(2).Value = GetFraction(Height)
 
         Load_Avail()
 
@@ -274,7 +274,7 @@ Public Class EditTicket
     Private Sub DeleteRowToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteRowToolStripMenuItem.Click
         'on confirmation delete active Row
         Dim value As DialogResult = MessageBox.Show("Delete Row?", "Delete Row", MessageBoxButtons.YesNo)
-        If value = Windows.Forms.DialogResult.Yes Then
+        If value = Windows.Forms.DialogResult.Yes AndAlso Not dgvEditTicket.Rows(rowIndex).IsNewRow Then
             dgvEditTicket.Rows.RemoveAt(rowIndex)
         End If
 

@@ -29,22 +29,22 @@ Public Class Item
         PartID = lPartID
         Dim LoadSQL As String = "Select Color,Width,Height from [Items Query] where PartID = ?"
 
-        Dim cn As New OleDbConnection(dbActions.Get_Connection_String)
-        cn.Open()
-        Dim LoadCmd As New OleDbCommand(LoadSQL, cn)
-        ' OleDb binds "?" placeholders by position, so parameters must be added in placeholder
-        ' order.
-        With LoadCmd.Parameters
-            .AddWithValue("@p1", PartID)
-        End With
-        Dim dr As OleDbDataReader = LoadCmd.ExecuteReader
-        ' If several rows match, the last row read wins.
-        While dr.Read
-            Color = dr("Color")
-            Width = dr("Width")
-            Height = dr("Height")
-        End While
-        cn.Close()
+        Using cn As New OleDbConnection(dbActions.Get_Connection_String)
+            cn.Open()
+            Dim LoadCmd As New OleDbCommand(LoadSQL, cn)
+            ' OleDb binds "?" placeholders by position, so parameters must be added in placeholder
+            ' order.
+            With LoadCmd.Parameters
+                .AddWithValue("@p1", PartID)
+            End With
+            Dim dr As OleDbDataReader = LoadCmd.ExecuteReader
+            ' If several rows match, the last row read wins.
+            While dr.Read
+                Color = dr("Color")
+                Width = dr("Width")
+                Height = dr("Height")
+            End While
+        End Using
 
         WidthFrac = Tools.GetFraction(Width)
         HeightFrac = Tools.GetFraction(Height)
@@ -57,20 +57,20 @@ Public Class Item
 
         Dim LoadSQL As String = "Select ID from [Items Query] where Color = ? and Width=? and Height=?"
 
-        Dim cn As New OleDbConnection(dbActions.Get_Connection_String)
-        cn.Open()
-        Dim LoadCmd As New OleDbCommand(LoadSQL, cn)
-        With LoadCmd.Parameters
-            .AddWithValue("@p1", Color)
-            .AddWithValue("@p2", Width)
-            .AddWithValue("@p3", Height)
-        End With
-        Dim dr As OleDbDataReader = LoadCmd.ExecuteReader
-        ' With no match, PartID keeps its earlier value, but the fractions are still computed.
-        While dr.Read
-            PartID = dr("ID")
-        End While
-        cn.Close()
+        Using cn As New OleDbConnection(dbActions.Get_Connection_String)
+            cn.Open()
+            Dim LoadCmd As New OleDbCommand(LoadSQL, cn)
+            With LoadCmd.Parameters
+                .AddWithValue("@p1", Color)
+                .AddWithValue("@p2", Width)
+                .AddWithValue("@p3", Height)
+            End With
+            Dim dr As OleDbDataReader = LoadCmd.ExecuteReader
+            ' With no match, PartID keeps its earlier value, but the fractions are still computed.
+            While dr.Read
+                PartID = dr("ID")
+            End While
+        End Using
 
         WidthFrac = Tools.GetFraction(Width)
         HeightFrac = Tools.GetFraction(Height)

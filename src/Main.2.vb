@@ -358,9 +358,11 @@ Partial Public Class Main
             Dim hti As DataGridView.HitTestInfo = dgvCustTickets.HitTest(e.X, e.Y)
             If hti.Type = DataGridViewHitTestType.Cell Then
                 ' The menu is attached only after a right-click on a cell. Right-clicks on headers
-                ' or blank space leave rowIndex unchanged.
+                ' or blank space take it off, so no earlier row is acted on.
                 dgvCustTickets.ContextMenuStrip = Me.cmsCustTickets
                 rowIndex = hti.RowIndex
+            Else
+                dgvCustTickets.ContextMenuStrip = Nothing
             End If
         End If
     End Sub
@@ -371,6 +373,8 @@ Partial Public Class Main
             If hti.Type = DataGridViewHitTestType.Cell Then
                 dgvViewInv.ContextMenuStrip = cmsItem
                 rowIndex = hti.RowIndex
+            Else
+                dgvViewInv.ContextMenuStrip = Nothing
             End If
         End If
     End Sub
@@ -585,9 +589,9 @@ Partial Public Class Main
 #Region "Form Load and Menu Helper functions"
 
     Private Sub Main_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Saved placement is restored only when the saved width is not 1000 and the saved height
-        ' is not 800. For example, a saved 1000x900 falls back to the default 1000x800.
-        If My.Settings.Size.Width <> 1000 And My.Settings.Size.Height <> 800 Then
+        ' Saved placement is restored unless the saved size is the default 1000x800. For example, a
+        ' saved 1000x900 is restored.
+        If My.Settings.Size.Width <> 1000 Or My.Settings.Size.Height <> 800 Then
             Me.Location = My.Settings.Location
             Me.WindowState = My.Settings.WindowState
             Me.Size = My.Settings.Size
@@ -645,8 +649,8 @@ Partial Public Class Main
         Else
             If MessageBox.Show("Invalid Options, please update", "Options", MessageBoxButtons.OK) = DialogResult.OK Then
                 Dim frmOptions As New Options
-                frmOptions.ShowDialog()
                 frmOptions.ControlBox = False
+                frmOptions.ShowDialog()
             End If
         End If
 
@@ -664,7 +668,7 @@ Partial Public Class Main
             Exit Function
         ElseIf Not File.Exists(My.Settings.BribeRaConnectionStringSQLite.ToString) Then
             Exit Function
-        ElseIf dbActions.Get_Option_Value("OrderURL") Is String.Empty Then
+        ElseIf dbActions.Get_Option_Value("OrderURL") = String.Empty Then
             Exit Function
         End If
         Good_Options = True

@@ -33,7 +33,7 @@ Partial Public Class Main
             End If
         End If
         If strSearchBox.Length > 0 Then
-            strSearch = "Color like '" & strSearchBox & "'"
+            strSearch = "Color like '" & strSearchBox.Replace("'", "''") & "'"
             ' Width and height are compared only for numeric input. Text input matches only the
             ' colour pattern.
             If IsNumeric(strSearchBox) Then
@@ -52,7 +52,7 @@ Partial Public Class Main
         ' The HP exclusion is appended to whatever filter was built. With no colour and no search
         ' text it is the whole filter.
         If dv.RowFilter.Length > 0 Then
-            dv.RowFilter = dv.RowFilter + " and description not like '%HP%'"
+            dv.RowFilter = "(" + dv.RowFilter + ") and description not like '%HP%'"
         Else
             dv.RowFilter = "description not like '%HP%'"
         End If
@@ -144,7 +144,7 @@ Partial Public Class Main
         End If
 
         ' HP descriptions always report 0 available, whatever the inventory row holds.
-        If strDesc.Contains("HP") Then
+        If strDesc IsNot Nothing AndAlso strDesc.Contains("HP") Then
             intAvail = 0
         End If
 
@@ -273,12 +273,14 @@ Partial Public Class Main
 
     Private Sub dgvCustOrder_MouseDown(sender As Object, e As MouseEventArgs) Handles dgvCustOrder.MouseDown
         ' The menu is attached and the row recorded only for a right-click on a cell. A click on a
-        ' header or empty space leaves the previous row in rowIndex.
+        ' header or empty space takes the menu off.
         If e.Button = MouseButtons.Right Then
             Dim HTI As DataGridView.HitTestInfo = Me.dgvCustOrder.HitTest(e.X, e.Y)
             If HTI.Type = DataGridViewHitTestType.Cell Then
                 dgvCustOrder.ContextMenuStrip = cmsAltItem
                 rowIndex = HTI.RowIndex
+            Else
+                dgvCustOrder.ContextMenuStrip = Nothing
             End If
         End If
     End Sub
@@ -292,15 +294,15 @@ Partial Public Class Main
         frmViewAlts.Show()
     End Sub
     Public Sub Update_Cust_Order(intRowIdx As Integer, Width As Double, Height As Double)
-        dgvCustOrder.Rows(intRowIdx).Cells(3).Value = Width
-        dgvCustOrder.Rows(intRowIdx).Cells(4).Value = Height
+        dgvCustOrder.Rows(intRowIdx).Cells(1).Value = Width
+        dgvCustOrder.Rows(intRowIdx).Cells(2).Value = Height
         For Each row As DataGridViewRow In dgvCustOrder.Rows
             If Not row.IsNewRow Then
                 Dim Color = cbColors.SelectedValue
-                Dim dblWidth = row.Cells(3).Value
-                Dim dblHeight = row.Cells(4).Value
+                Dim dblWidth = row.Cells(1).Value
+                Dim dblHeight = row.Cells(2).Value
                 Dim intCnt As Integer = Get_Inv_Cnt(Color, GetDecimal(dblWidth), GetDecimal(dblHeight))
-                row.Cells(5).Value = intCnt
+                row.Cells(4).Value = intCnt
             End If
         Next
     End Sub
@@ -321,7 +323,7 @@ Partial Public Class Main
         Next
     End Sub
     Private Sub DeleteRowToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteRowToolStripMenuItem.Click
-        dgvCustOrder.Rows.RemoveAt(rowIndex)
+        If Not dgvCustOrder.Rows(rowIndex).IsNewRow Then dgvCustOrder.Rows.RemoveAt(rowIndex)
     End Sub
 
     Private Sub ProcessToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ProcessToolStripMenuItem1.Click

@@ -45,7 +45,7 @@ Public Class Options
     Private Sub Fill_Options()
         If System.IO.File.Exists(My.Settings.BribeRaConnectionStringSQLite.ToString) Then
             tbDBConnString.Text = My.Settings.BribeRaConnectionStringSQLite
-            ofdDBFile.InitialDirectory = My.Settings.BribeRaConnectionStringSQLite
+            ofdDBFile.InitialDirectory = System.IO.Path.GetDirectoryName(My.Settings.BribeRaConnectionStringSQLite)
             ofdDBFile.FileName = My.Settings.BribeRaConnectionStringSQLite
             Fill_Colors()
 

@@ -7,24 +7,24 @@ Public Class Tools
     ''' </summary>
     Public Shared Function GetFraction(ByVal d As Double) As String
         If CStr(d).IndexOf(".") > 0 Then
-            Dim denom As Int32 = CInt(1 * 10 ^ d.ToString().Split(CChar("."))(1).Length)
-            Dim num As Int32 = d.ToString().Split(CChar("."))(1)
+            Dim denom As Int64 = CLng(1 * 10 ^ d.ToString().Split(CChar("."))(1).Length)
+            Dim num As Int64 = d.ToString().Split(CChar("."))(1)
 
-            Dim mn As Int32 = num
-            Dim mx As Int32 = denom
-            Dim n As Int32 = 0
+            Dim mn As Int64 = num
+            Dim mx As Int64 = denom
+            Dim n As Int64 = 0
 
             ' Euclid's algorithm: when mx reaches 0, mn holds the greatest common divisor of num
             ' and denom.
             While mx <> 0
-                n = CInt(mn Mod mx)
+                n = CLng(mn Mod mx)
                 mn = mx
                 mx = n
             End While
 
             Dim whole As String = d.ToString.Split(CChar("."))(0)
 
-            Dim ret As String = whole + " " + CStr(num / mn) + "/" + CStr(denom / mn)
+            Dim ret As String = whole + " " + CStr(num \ mn) + "/" + CStr(denom \ mn)
             Return ret
         Else
             Return CStr(d)

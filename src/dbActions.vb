@@ -351,8 +351,8 @@ Public Class dbActions
 
                         strColor = dr("color")
                         ' Width and height are the fraction columns, e.g. 23.5 and 64 give
-                        ' "(<short colour>) 23 1/2x64", as CreatePart writes it.
-                        strSizeDesc = "(" & GetColorAbv(strColor) & ") " & dr("width") & "x" & dr("Height")
+                        ' "(<short colour>) 23 1/2x64", with "*" on exact sizes, as CreatePart writes it.
+                        strSizeDesc = "(" & GetColorAbv(strColor) & ") " & dr("width") & "x" & dr("Height") & IIf(dr("ExactSize") = 1, "*", "")
 
                         Using sqlcmd As New SQLite.SQLiteCommand(UpdateDesc, sqlcon, sqltrans)
                             With sqlcmd.Parameters
@@ -389,7 +389,7 @@ Public Class dbActions
 
         Dim MasterID As String = Nothing
 
-        Dim blnOrderExists As Boolean = Order_Exists(orderNum)
+        Dim blnOrderExists As Boolean = Order_Exists(orderNum.ToUpper)
 
         If blnOrderExists = True Then
             Dim result As DialogResult = MessageBox.Show("This order number already exists. " & vbNewLine & "Please enter another", "Order Exists", MessageBoxButtons.OK)
@@ -459,7 +459,7 @@ Public Class dbActions
             Using sqlcmd As New SQLite.SQLiteCommand(sqlDet, con, transaction)
                 With sqlcmd.Parameters
                     .AddWithValue("@p1", intMasterID)
-                    .AddWithValue("@p2", orderNum)
+                    .AddWithValue("@p2", orderNum.ToUpper)
                     .AddWithValue("@p3", intPartID)
                     .AddWithValue("@p4", 1)
                     .AddWithValue("@p5", dr("location").ToString.ToUpper)
@@ -1063,15 +1063,18 @@ Public Class dbActions
     Public Shared Function GetColorID(Color As String) As Integer
         Dim sqlSelct As String = "Select ID from t_Colors where Color = ?"
         Dim intColorID As Integer = -1
-        Dim sqlcon As New SQLite.SQLiteConnection(Get_Connection_String)
-        sqlcon.Open()
-        Dim sqlcmd As New SQLite.SQLiteCommand(sqlSelct, sqlcon)
-        sqlcmd.Parameters.AddWithValue("@p1", Color)
-        'Connect to database and query
-        Dim sqlReader As SQLite.SQLiteDataReader = sqlcmd.ExecuteReader
-        Do While sqlReader.Read
-            intColorID = CInt(sqlReader("ID"))
-        Loop
+        Using sqlcon As New SQLite.SQLiteConnection(Get_Connection_String)
+            sqlcon.Open()
+            Using sqlcmd As New SQLite.SQLiteCommand(sqlSelct, sqlcon)
+                sqlcmd.Parameters.AddWithValue("@p1", Color)
+                'Connect to database and query
+                Using sqlReader As SQLite.SQLiteDataReader = sqlcmd.ExecuteReader
+                    Do While sqlReader.Read
+                        intColorID = CInt(sqlReader("ID"))
+                    Loop
+                End Using
+            End Using
+        End Using
         Return intColorID
     End Function
 
@@ -1094,15 +1097,18 @@ Public Class dbActions
     Public Shared Function GetColorAbv(Color As String) As String
         Dim sqlSelct As String = "Select Color_Short from t_Colors where Color = ?"
         Dim strColorAbv As String = ""
-        Dim sqlcon As New SQLite.SQLiteConnection(Get_Connection_String)
-        sqlcon.Open()
-        Dim sqlcmd As New SQLite.SQLiteCommand(sqlSelct, sqlcon)
-        sqlcmd.Parameters.AddWithValue("@p1", Color)
-        'Connect to database and query
-        Dim sqlReader As SQLite.SQLiteDataReader = sqlcmd.ExecuteReader
-        Do While sqlReader.Read
-            strColorAbv = CStr(sqlReader("Color_Short"))
-        Loop
+        Using sqlcon As New SQLite.SQLiteConnection(Get_Connection_String)
+            sqlcon.Open()
+            Using sqlcmd As New SQLite.SQLiteCommand(sqlSelct, sqlcon)
+                sqlcmd.Parameters.AddWithValue("@p1", Color)
+                'Connect to database and query
+                Using sqlReader As SQLite.SQLiteDataReader = sqlcmd.ExecuteReader
+                    Do While sqlReader.Read
+                        strColorAbv = CStr(sqlReader("Color_Short"))
+                    Loop
+                End Using
+            End Using
+        End Using
         Return strColorAbv
     End Function
 
@@ -1562,7 +1568,7 @@ Public Class dbActions
     ''' </summary>
     Public Shared Function Get_Pricing_ID(strSourceDesc As String) As Object
         Dim intPricingID As Integer = -1
-        Dim SQLstr As String = "Select id from pricing where desc = ?"
+        Dim SQLstr As String = "Select id from t_pricing where desc = ?"
 
         Using sqlcon As New SQLite.SQLiteConnection(Get_Connection_String)
             sqlcon.Open()
@@ -1615,7 +1621,7 @@ Public Class dbActions
 
         dv.RowFilter = "sourcedesc = '" & strSourceDesc & "'"
 
-        If dv.Table.Rows.Count > 0 Then
+        If dv.Count > 0 Then
             intPricingID = CInt(dv(0)("id"))
         End If
 

@@ -39,9 +39,9 @@ Public Class HousekeepingTests
     End Sub
 
     <Theory>
-    <InlineData(1200, 900, 1200, 900)>
-    <InlineData(1000, 900, 1000, 800)>
-    Public Sub Start_RestoresTheSavedSizeUnlessItIs1000Wide(savedWidth As Integer, savedHeight As Integer, width As Integer, height As Integer)
+    <InlineData(1000, 900, 1000, 900)>
+    <InlineData(1200, 800, 1200, 800)>
+    Public Sub Start_RestoresASavedSizeThatDiffersInOneDimension(savedWidth As Integer, savedHeight As Integer, width As Integer, height As Integer)
         CreateWithOptions()
         SelriRel.My.MySettings.Default.Size = New Drawing.Size(savedWidth, savedHeight)
         SelriRel.My.MySettings.Default.WindowState = FormWindowState.Normal

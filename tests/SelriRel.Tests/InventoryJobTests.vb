@@ -101,6 +101,15 @@ Public Class InventoryJobTests
     End Sub
 
     <Fact>
+    Public Sub Get_Pricing_ID_FindsThePricingRowByItsDescription()
+        CreateWithOptions()
+        Assert.Equal(2, dbActions.Get_Pricing_ID("Container"))
+        Dim pricing As DataTable = dbActions.Get_Pricing_DT()
+        Assert.Equal(1, dbActions.Get_Pricing_ID("Stateside", pricing))
+        Assert.Equal(-1, dbActions.Get_Pricing_ID("Air", pricing))
+    End Sub
+
+    <Fact>
     Public Sub ViewInventory_DeleteRemovesAnUnusedPart()
         CreateWithOptions()
         AddPart("White", 30, 60, 0)

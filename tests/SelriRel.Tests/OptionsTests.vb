@@ -73,6 +73,20 @@ Public Class OptionsTests
     End Sub
 
     <Fact>
+    Public Sub ColourLookups_CloseTheirConnections()
+        CreateWithOptions()
+        ' Handles that earlier tests left to the finalizer are closed first.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+        Dim openFiles As Integer = IO.Directory.GetFileSystemEntries("/proc/self/fd").Length
+        For i As Integer = 1 To 3
+            Assert.Equal("W", dbActions.GetColorAbv("White"))
+            Assert.Equal(-1, dbActions.GetColorID("Red"))
+        Next
+        Assert.Equal(openFiles, IO.Directory.GetFileSystemEntries("/proc/self/fd").Length)
+    End Sub
+
+    <Fact>
     Public Sub Set_Option_Value_InsertsThenUpdates()
         Create()
         Assert.Equal("", dbActions.Get_Option_Value("LongWidth"))
@@ -86,12 +100,14 @@ Public Class OptionsTests
     Public Sub UpdateDescriptions_RewritesEveryPartButHP()
         CreateWithOptions()
         Dim plain As Integer = AddPart("Black", 23.5, 64, 2, description:="old")
+        Dim exact As Integer = AddPart("Black", 23.5, 64, 1, exact:=True, description:="old")
         Dim hp As Integer = AddPart("White", 30, 60, 1, description:="(W) HP")
         Using boxes As New MessageBoxes
             dbActions.Update_Description()
             Assert.Equal({"Descriptions updated"}, boxes.Texts)
         End Using
         Assert.Equal("(B) 23 1/2x64", Scalar("select Description from t_items where ID = ?", plain))
+        Assert.Equal("(B) 23 1/2x64*", Scalar("select Description from t_items where ID = ?", exact))
         Assert.Equal("(W) HP", Scalar("select Description from t_items where ID = ?", hp))
     End Sub
 

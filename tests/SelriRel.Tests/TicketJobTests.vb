@@ -102,6 +102,8 @@ Public Class TicketJobTests
         AddPart("White", 31, 66, 2)
         Using main As Main = OpenOrderEntry("White")
             Dim row = EnterRow(main, "kitchen", "30", "60")
+            ' A row with no height yet has no Assigned Size; its count is 0.
+            Dim den = EnterRow(main, "den", "31", Nothing)
             RightClick(main.dgvCustOrder, 0, 0)
             main.ViewAlternativesToolStripMenuItem.PerformClick()
             Dim alts As ViewAlts = Opened(Of ViewAlts)()
@@ -110,6 +112,7 @@ Public Class TicketJobTests
             ' The Update button is hidden; a double-click on the row sends it back.
             CallHidden(alts.dgvAlts, GetType(DataGridView), "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 1))
             Assert.Equal("(W) 31x66", row.Cells(3).Value)
+            Assert.Equal(0, den.Cells(4).Value)
             Assert.True(alts.IsDisposed)
         End Using
     End Sub
@@ -131,6 +134,50 @@ Public Class TicketJobTests
             Assert.Equal({"(W) 23.5x64"}, alts.dgvAlts.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)))
             Assert.True(alts.Panel1.Top > alts.dgvAlts.Bottom)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub OrderGrids_SizeUpdatesFillTheSizeColumnsAndDeleteRowKeepsTheNewRow()
+        CreateWithOptions()
+        AddPart("White", 23.5, 64, 4)
+        AddOrder("A1", Date.Today.AddDays(2), AddPart("White", 30, 60, 2))
+        Using main As Main = OpenOrderEntry("White"), boxes As New MessageBoxes(DialogResult.Yes)
+            Dim row = EnterRow(main, "kitchen", "30", "60")
+            main.Update_Cust_Order(0, 23.5, 64)
+            Assert.Equal("23.5|64|(W) 23.5x64|4", String.Join("|", row.Cells.Cast(Of DataGridViewCell).Skip(1).Select(Function(c) c.Value)))
+            RightClick(main.dgvCustOrder, 0, main.dgvCustOrder.NewRowIndex)
+            main.DeleteRowToolStripMenuItem.PerformClick()
+            Assert.Equal(2, main.dgvCustOrder.Rows.Count)
+
+            main.ViewOrdersToolStripMenuItem.PerformClick()
+            RightClick(main.dgvCustTickets, 1, 0)
+            main.EditTicketToolStripMenuItem.PerformClick()
+            Dim edit As EditTicket = Opened(Of EditTicket)()
+            edit.Update_Cust_Order(0, 23.5, 64)
+            RightClick(edit.dgvEditTicket, 0, edit.dgvEditTicket.NewRowIndex)
+            edit.DeleteRowToolStripMenuItem.PerformClick()
+            Assert.Equal("KITCHEN|23 1/2|64|(W) 23.5x64|4", String.Join("|", edit.dgvEditTicket.Rows(0).Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value)))
+            Assert.Equal(2, edit.dgvEditTicket.Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Create_Cust_Order_StoresAndChecksTheUpperCasedNumber()
+        CreateWithOptions()
+        Dim part As Integer = AddPart("White", 30, 60, 2)
+        Dim lines As New DataTable
+        For Each name In {"Color", "AssignedSize", "Location", "Width", "Height"}
+            lines.Columns.Add(name)
+        Next
+        lines.Rows.Add("White", "(W) 30x60", "hall", "30", "60")
+        Dim created As Boolean
+        dbActions.Create_Cust_Order(lines, "lwf7", "", False, Date.Today, False, created, "2 Oak St")
+        Assert.Equal(CLng(part), Scalar("select ItemID from t_OrderDetail where OrderNumber = 'LWF7'"))
+        Using boxes As New MessageBoxes
+            dbActions.Create_Cust_Order(lines, "lwf7", "", False, Date.Today, False, created, "2 Oak St")
+            Assert.False(created)
+        End Using
+        Assert.Equal(1L, Scalar("select count(*) from t_OrderMaster"))
     End Sub
 
     <Fact>

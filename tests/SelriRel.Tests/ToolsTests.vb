@@ -5,6 +5,8 @@ Public Class ToolsTests
         Assert.Equal("23 1/2", Tools.GetFraction(23.5))
         Assert.Equal("2 1/4", Tools.GetFraction(2.25))
         Assert.Equal("30", Tools.GetFraction(30))
+        ' A third has more decimal digits than an Int32 power of ten holds.
+        Assert.Equal(1 / 3, Tools.GetDecimal(Tools.GetFraction(1 / 3)), 12)
     End Sub
 
     <Fact>
