@@ -249,11 +249,11 @@ Partial Public Class Main
         Dim strName As String = dgvViewInv(0, rowIndex).Value
         Dim dblWidth As Double = GetDecimal(dgvViewInv(1, rowIndex).Value)
         Dim dblHeight As Double = GetDecimal(dgvViewInv(2, rowIndex).Value)
-        Dim blnProcessed As Boolean = dgvViewInv(3, rowIndex).Value
+        Dim blnExact As Boolean = dgvViewInv(3, rowIndex).Value
 
         Dim dlgResult As DialogResult = MessageBox.Show("Are you sure you want to delete this item?", "Delete item", MessageBoxButtons.YesNo)
         If dlgResult = System.Windows.Forms.DialogResult.Yes Then
-            Delete_Item(strName, dblWidth, dblHeight, blnProcessed, blnDeleted)
+            Delete_Item(strName, dblWidth, dblHeight, blnExact, blnDeleted)
             ' The grid is reloaded only when Delete_Item reports that the item was removed. A
             ' failed delete leaves the current view as it is.
             If blnDeleted Then
@@ -523,13 +523,13 @@ Partial Public Class Main
 
     Private Sub UnProcessTicketToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UnProcessTicketToolStripMenuItem.Click
         Dim strOrderNumber As String = dgvCustTickets(1, rowIndex).Value
-        Dim blnProcessed As Boolean = False
+        Dim blnUnprocessed As Boolean = False
         Dim dlgResult As DialogResult = MessageBox.Show("Are you sure you want to unprocess this ticket?", "Unprocess Ticket", MessageBoxButtons.YesNo)
         If dlgResult = System.Windows.Forms.DialogResult.Yes Then
-            UnProcess_Order(strOrderNumber, blnProcessed)
+            UnProcess_Order(strOrderNumber, blnUnprocessed)
             ' The search is rerun only when UnProcess_Order reports success, so the ticket list
             ' shows the new state.
-            If blnProcessed = True Then
+            If blnUnprocessed = True Then
                 ApplySearch()
             End If
         Else

@@ -1,6 +1,6 @@
 Public Class Options
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnChooseDB.Click
+    Private Sub btnChooseDB_Click(sender As Object, e As EventArgs) Handles btnChooseDB.Click
         If ofdDBFile.ShowDialog() = DialogResult.OK Then
             tbDBConnString.Text = ofdDBFile.FileName
         End If

@@ -16,16 +16,16 @@ Public Class Process
     End Sub
 
     Private Sub btnProcess_Click(sender As Object, e As EventArgs) Handles btnProcess.Click
-        Dim blnMeasValid As Boolean = False
+        Dim blnProcessed As Boolean = False
         If tbEmployee.Text.Length > 0 Then
-            dbActions.Process_Order(OrderNumber, tbEmployee.Text.ToUpper, blnMeasValid)
+            dbActions.Process_Order(OrderNumber, tbEmployee.Text.ToUpper, blnProcessed)
         Else
             MessageBox.Show("Employee is required")
         End If
 
-        ' The form stays open unless blnMeasValid comes back True from Process_Order. The ticket
+        ' The form stays open unless blnProcessed comes back True from Process_Order. The ticket
         ' list refreshes only in that case.
-        If blnMeasValid Then
+        If blnProcessed Then
             My.Forms.Main.RefreshCustTickets()
             Me.Close()
         End If

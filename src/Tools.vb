@@ -69,22 +69,22 @@ Public Class Tools
     ''' 0.75, 4 and 48. For 30 x 60, widths 29.625 to 33 and heights 60 to 72 match.
     ''' </summary>
     Public Shared Function Get_Item_Alternates(Color As String, Width As Double, Height As Double, Optional ByRef dtCurInv As DataTable = Nothing, Optional ByVal NumItems As Integer = -1, Optional IncludeLowStock As Boolean = False, Optional blnOverRide As Boolean = False, Optional ByVal StateSide As Boolean = False, Optional ByVal jpof As Decimal = 0, Optional ByVal cutcost As Decimal = 0) As DataTable
-        Dim ovralt As Double = 0.375
-        Dim underWidth As Integer = 3
-        Dim underLength As Integer = 0
-        Dim overLength As Integer = 12
+        Dim widthUnder As Double = 0.375
+        Dim widthOver As Integer = 3
+        Dim heightUnder As Integer = 0
+        Dim heightOver As Integer = 12
 
 
         If blnOverRide Then
-            underWidth = 4
-            ovralt = 0.75
-            overLength = 48
+            widthOver = 4
+            widthUnder = 0.75
+            heightOver = 48
         End If
 
-        Dim minWidth As Double = Width - (ovralt)
-        Dim maxWidth As Double = Width + (underWidth)
-        Dim minHeight As Double = (Height - underLength)
-        Dim maxHeight As Double = (Height + overLength)
+        Dim minWidth As Double = Width - (widthUnder)
+        Dim maxWidth As Double = Width + (widthOver)
+        Dim minHeight As Double = (Height - heightUnder)
+        Dim maxHeight As Double = (Height + heightOver)
 
         Dim ctr = 0
         Dim dt As New DataTable

@@ -88,15 +88,15 @@ Public Class ViewAlts
         ' MultiSelect is off and FullRowSelect is on, so every selected cell is in the same row.
         Dim rowidx As Integer = dgvAlts.SelectedCells(0).RowIndex
         ' Column 0 is Description; reordering the grid columns changes what is sent back as the
-        ' new colour.
-        Dim NewColor As String = dgvAlts.Item(0, rowidx).Value
+        ' new description.
+        Dim NewDesc As String = dgvAlts.Item(0, rowidx).Value
 
         ' The target is chosen by form Name; any other caller gets no update, but this window
         ' still closes.
         If refForm.Name = "Main" Then
-            CType(refForm, Main).Update_Cust_Order(intRowIdx, NewColor)
+            CType(refForm, Main).Update_Cust_Order(intRowIdx, NewDesc)
         ElseIf refForm.Name = "EditTicket" Then
-            CType(refForm, EditTicket).Update_Cust_Order(intRowIdx, NewColor)
+            CType(refForm, EditTicket).Update_Cust_Order(intRowIdx, NewDesc)
         End If
 
 

@@ -1,5 +1,5 @@
 Public Class cfInventory
-    Private Sub Main_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub cfInventory_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim invDT As DataTable = dbActions.Get_FullInventory_DT(False, 0)
         Dim invDTView As DataView = invDT.DefaultView
         ' Must run before the filter, which reads the combo's selected color.
