@@ -98,7 +98,7 @@ Public Class DBMigrate
         ' one second make the second copy throw.
         Dim CurrentTime As DateTime = DateTime.Now
         ' This setting is used as the file path of the database.
-        Dim DBpath As String = My.Settings.BribeRaConnectionStringSQLite.ToString
+        Dim DBpath As String = My.Settings.BribeRaConnectionStringSQLite
         Dim DBBACKUPpath As String = DBpath & ".bak" & CurrentTime.ToString("yyyyMMddHHmmss")
         File.Copy(DBpath, DBBACKUPpath)
 
@@ -128,7 +128,7 @@ Public Class DBMigrate
             Catch ex As Exception
                 transaction.Rollback()
                 logger.Error("Database NOT upgraded!")
-                logger.Error(ex.Message.ToString)
+                logger.Error(ex.Message)
                 MessageBox.Show("Database NOT upgraded! " & Environment.NewLine & "Database Version= " & DBVersion & Environment.NewLine & "Application Version= " & AppVersion & Environment.NewLine & Environment.NewLine & "Application will now exit.")
                 Application.Exit()
             Finally
@@ -172,7 +172,6 @@ Public Class DBMigrate
         For Each sScript As String In lList
             dict.Add(sScript, GetItem(sScript))
         Next
-        lList = Nothing
         Return dict
 
     End Function

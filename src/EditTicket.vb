@@ -261,12 +261,11 @@ Public Class EditTicket
 
     Private Sub ViewAlternativesToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles ViewAlternativesToolStripMenuItem.Click
         Dim strColor As String = cbColors.SelectedValue
-        Dim currow As Integer = rowIndex
         Dim dblWidth As Double = GetDecimal(dgvEditTicket.Item(1, rowIndex).Value)
         Dim dblHeight As Double = GetDecimal(dgvEditTicket.Item(2, rowIndex).Value)
 
         Dim fmAlts As New ViewAlts
-        fmAlts.SetSize(currow, strColor, dblWidth, dblHeight, Me, dtCurInventory)
+        fmAlts.SetSize(rowIndex, strColor, dblWidth, dblHeight, Me, dtCurInventory)
 
         fmAlts.Show()
     End Sub
@@ -283,7 +282,7 @@ Public Class EditTicket
 
     Private Function GetAssignedSize(strColor As String, dblWidth As Double, dblHeight As Double, dinstallDate As Date) As DataRow
 
-        Dim dtAlts As New DataTable
+        Dim dtAlts As DataTable
 
         ' first get any matchs for same widths and close height for immediate install date
         If (dinstallDate - Now).Days < 6 Then
@@ -317,13 +316,11 @@ Public Class EditTicket
     End Function
 
     Private Sub UseHPToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UseHPToolStripMenuItem.Click
-        Dim strColor As String = cbColors.SelectedValue
         dgvEditTicket.Rows(rowIndex).Cells(3).Value = "HP"
         dgvEditTicket.Rows(rowIndex).Cells(4).Value = 0
     End Sub
 
     Private Sub SetCustomToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SetCustomToolStripMenuItem.Click
-        Dim strColor As String = cbColors.SelectedValue
         dgvEditTicket.Rows(rowIndex).Cells(3).Value = "Custom"
         dgvEditTicket.Rows(rowIndex).Cells(4).Value = 0
     End Sub

@@ -69,8 +69,7 @@ Partial Public Class Main
     End Sub
     Private Sub Bind_DGV_Colors(ByRef dgv As DataGridView, colName As String)
         Dim dgvCbColor As New DataGridViewComboBoxColumn
-        Dim dtColors As New DataTable
-        dtColors = GetColorDT()
+        Dim dtColors As DataTable = GetColorDT()
         dgvCbColor.DataSource = dtColors
         dgvCbColor.Name = "Color"
         dgvCbColor.HeaderText = "Color"
@@ -81,8 +80,7 @@ Partial Public Class Main
     End Sub
     Private Sub Bind_DGV_Pricing(ByRef dgv As DataGridView, colName As String)
         Dim dgvCbSource As New DataGridViewComboBoxColumn
-        Dim dtPricing As New DataTable
-        dtPricing = Get_Pricing_DT()
+        Dim dtPricing As DataTable = Get_Pricing_DT()
         dgvCbSource.DataSource = dtPricing
         dgvCbSource.Name = "SourceDesc"
         dgvCbSource.HeaderText = "Source"
@@ -152,7 +150,7 @@ Partial Public Class Main
 
     End Function
     Private Function GetAssignedSize(strColor As String, dblWidth As Double, dblHeight As Double, dInstallDate As Date) As DataRow
-        Dim dt As New DataTable
+        Dim dt As DataTable
         Dim intDayDiff As Integer
 
         'calculate day difference for determining lead time
@@ -361,14 +359,12 @@ Partial Public Class Main
     End Sub
 
     Private Sub UseHPToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UseHPToolStripMenuItem.Click
-        Dim strColor As String = cbColors.SelectedValue
         ' An HP row gets a count of 0, matching the HP rule in Get_Inv_Cnt.
         dgvCustOrder.Rows(rowIndex).Cells(3).Value = "HP"
         dgvCustOrder.Rows(rowIndex).Cells(4).Value = 0
     End Sub
 
     Private Sub SetCustomToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SetCustomToolStripMenuItem.Click
-        Dim strColor As String = cbColors.SelectedValue
         ' Custom rows are not looked up in inventory, so their count is fixed at 0.
         dgvCustOrder.Rows(rowIndex).Cells(3).Value = "Custom"
         dgvCustOrder.Rows(rowIndex).Cells(4).Value = 0
@@ -415,7 +411,6 @@ Partial Public Class Main
     End Sub
 
     Private Sub OpenLogFolderToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenLogFolderToolStripMenuItem.Click
-        Dim path As String = My.Application.Info.DirectoryPath + "\logs"
         OpenWithShell(UserDataLogPath)
     End Sub
 

@@ -666,7 +666,7 @@ Partial Public Class Main
         ' OrderURL option is read from the database.
         If My.Settings.BribeRaConnectionStringSQLite = String.Empty Then
             Exit Function
-        ElseIf Not File.Exists(My.Settings.BribeRaConnectionStringSQLite.ToString) Then
+        ElseIf Not File.Exists(My.Settings.BribeRaConnectionStringSQLite) Then
             Exit Function
         ElseIf dbActions.Get_Option_Value("OrderURL") = String.Empty Then
             Exit Function

@@ -43,7 +43,7 @@ Public Class Options
     ''' and later ones unchanged.
     ''' </summary>
     Private Sub Fill_Options()
-        If System.IO.File.Exists(My.Settings.BribeRaConnectionStringSQLite.ToString) Then
+        If System.IO.File.Exists(My.Settings.BribeRaConnectionStringSQLite) Then
             tbDBConnString.Text = My.Settings.BribeRaConnectionStringSQLite
             ofdDBFile.InitialDirectory = System.IO.Path.GetDirectoryName(My.Settings.BribeRaConnectionStringSQLite)
             ofdDBFile.FileName = My.Settings.BribeRaConnectionStringSQLite
@@ -61,9 +61,7 @@ Public Class Options
     End Sub
 
     Private Sub Update_DB(strDB As String)
-        Dim connStr As String
-        connStr = strDB
-        My.Settings.BribeRaConnectionStringSQLite = connStr
+        My.Settings.BribeRaConnectionStringSQLite = strDB
         My.Settings.Save()
         My.Settings.Reload()
     End Sub

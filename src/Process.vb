@@ -11,7 +11,6 @@ Public Class Process
 
     Private Sub Process_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         lblOrderNum.Text = "Order Number: " & OrderNumber
-        Dim lblwidth As Double = Me.Width / 2 - lblOrderNum.Width / 2
         lblOrderNum.TextAlign = ContentAlignment.MiddleCenter
     End Sub
 

@@ -7,8 +7,8 @@ Public Class Tools
     ''' </summary>
     Public Shared Function GetFraction(ByVal d As Double) As String
         If CStr(d).IndexOf(".") > 0 Then
-            Dim denom As Int64 = CLng(1 * 10 ^ d.ToString().Split(CChar("."))(1).Length)
-            Dim num As Int64 = d.ToString().Split(CChar("."))(1)
+            Dim denom As Int64 = CLng(10 ^ d.ToString().Split("."c)(1).Length)
+            Dim num As Int64 = d.ToString().Split("."c)(1)
 
             Dim mn As Int64 = num
             Dim mx As Int64 = denom
@@ -17,15 +17,14 @@ Public Class Tools
             ' Euclid's algorithm: when mx reaches 0, mn holds the greatest common divisor of num
             ' and denom.
             While mx <> 0
-                n = CLng(mn Mod mx)
+                n = mn Mod mx
                 mn = mx
                 mx = n
             End While
 
-            Dim whole As String = d.ToString.Split(CChar("."))(0)
+            Dim whole As String = d.ToString.Split("."c)(0)
 
-            Dim ret As String = whole + " " + CStr(num \ mn) + "/" + CStr(denom \ mn)
-            Return ret
+            Return whole + " " + CStr(num \ mn) + "/" + CStr(denom \ mn)
         Else
             Return CStr(d)
         End If
@@ -86,7 +85,6 @@ Public Class Tools
         Dim minHeight As Double = (Height - heightUnder)
         Dim maxHeight As Double = (Height + heightOver)
 
-        Dim ctr = 0
         Dim dt As New DataTable
         If dtCurInv IsNot Nothing Then
             ' Works on a copy so the width and cost edits below leave the caller's table

@@ -1253,8 +1253,6 @@ Public Class dbActions
         End If
 
         Dim sqlStr As String = sqlRun & sqlGroup
-        Dim sqlOrderBy As String = ""
-
         Dim dtUsg As DataTable = New DataTable
 
         Using sqlcon As New SQLite.SQLiteConnection(Get_Connection_String)
@@ -1278,8 +1276,6 @@ Public Class dbActions
         If dtStart <> Nothing Then
             sqlRun = sqlRun & " and cast(iyear||imonth as integer) >= " & Format(dtStart, "yyyyMM") & " and cast(iyear||imonth as integer) <= " & Format(dtEnd, "yyyyMM")
         End If
-
-        Dim sqlOrderBy As String = ""
 
         Dim dtUsg As DataTable = New DataTable
 
@@ -1734,7 +1730,6 @@ Public Class dbActions
     End Function
 
     Public Shared Function GetUnProcessedCustTickets() As DataTable
-        Dim datLimit As Date = Date.Now.AddDays(-14)
         Dim sqlStr As String = "select OrderNumber, Strftime('%Y-%m-%d',DateEntered) as DateEntered, Strftime('%Y-%m-%d',DateProcessed) as DateProcessed, " &
                                 "Processed, Processedby, Strftime('%Y-%m-%d',InstallDate) as InstallDate, IncludesCustoms, Upper(Address) as Address " &
                                 "from v_AllOrders where Processed = 0 order by DateEntered asc"
@@ -1982,7 +1977,7 @@ Public Class dbActions
     ''' </summary>
     Public Shared Function Get_Connection_String() As String
         Dim strConnect As String = "DataSource="
-        Dim strDataSource As String = My.Settings.BribeRaConnectionStringSQLite.ToString
+        Dim strDataSource As String = My.Settings.BribeRaConnectionStringSQLite
         Dim strAddl As String = ";Version=3;New=False;Compress=True;"
 
         Return strConnect & strDataSource & strAddl
