@@ -504,15 +504,15 @@ Partial Public Class Main
 #End Region
 
     Private Sub cmsCustTickets_Opening(sender As Object, e As CancelEventArgs) Handles cmsCustTickets.Opening
-        ' Items 3 and 4 are the process and unprocess commands. Exactly one is shown, depending on
-        ' the ticket's stored state, so reordering the menu breaks this.
+        ' Exactly one of the process and unprocess commands is shown, depending on the ticket's
+        ' stored state.
         Dim strOrderNumber As String = dgvCustTickets(1, rowIndex).Value
         If Order_Processed(strOrderNumber) Then
-            cmsCustTickets.Items(3).Visible = False
-            cmsCustTickets.Items(4).Visible = True
+            ProcessToolStripMenuItem1.Visible = False
+            UnProcessTicketToolStripMenuItem.Visible = True
         Else
-            cmsCustTickets.Items(3).Visible = True
-            cmsCustTickets.Items(4).Visible = False
+            ProcessToolStripMenuItem1.Visible = True
+            UnProcessTicketToolStripMenuItem.Visible = False
         End If
     End Sub
 
